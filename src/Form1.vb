@@ -404,7 +404,7 @@ Partial Public Class Form1
         Cmb_Reklama.SelectedIndex = Split(Tmp_txt, " ")(10)
         Cmb_test.Visible = False
         Cmb_mig.Visible = False
-        Label2.Visible = False
+        Label3.Visible = False
         Label8.Visible = False
         ' Fields 13 and 14 exist only for series above 11. If they are missing or out of range,
         ' execution jumps to L_1 and the test and blink controls stay hidden.
@@ -414,7 +414,7 @@ Partial Public Class Form1
             Cmb_mig.SelectedIndex = Split(Tmp_txt, " ")(14)
             Cmb_test.Visible = True
             Cmb_mig.Visible = True
-            Label2.Visible = True
+            Label3.Visible = True
             Label8.Visible = True
         End If
 L_1:    Cmb_b1.SelectedIndex = Split(Tmp_txt, " ")(6)
@@ -523,9 +523,9 @@ L_1:    Cmb_b1.SelectedIndex = Split(Tmp_txt, " ")(6)
         Text1 = ""
         If Cmb_b1.Text <> "" And Cmb_b3.Text <> "" Then
             If P_protokol = 5 Then
-                ' Index 0 to 7 gives a zero-padded width of 1 to 8 digits. Any higher index leaves
-                ' Text1 empty, so the packet carries no digits.
-                Select Case Cmb_b3.SelectedIndex
+                ' The list's index is the byte count: 1 to 8 give a zero-padded width of 1 to 8
+                ' digits. Any other count leaves Text1 empty, so the packet carries no digits.
+                Select Case Cmb_b3.SelectedIndex - 1
                     Case 0
                         Text1 = Format(TrackBar1.Value, "0")
                     Case 1

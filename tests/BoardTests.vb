@@ -65,6 +65,7 @@ Public Class BoardTests
         Assert.Equal(New Object() {1, "Синий", "120", "ДА", "ДА", "12", "Включена", "Включен", "Включено", "17", "6", "8"},
                      New Object() {f.Cmb_protokol.SelectedIndex, f.Cmb_color.Text, f.cmb_yark.Text, f.Cmd_KG.Text, f.Cmb_Err.Text, f.Cmb_font.Text,
                                    f.Cmb_Reklama.Text, f.Cmb_test.Text, f.Cmb_mig.Text, f.Cmb_b1.Text, f.Cmb_b2.Text, f.Cmb_b3.Text})
+        Assert.True(f.Label2.Visible AndAlso f.Label3.Visible)
     End Sub
 
     <Fact>
@@ -108,12 +109,25 @@ Public Class BoardTests
         Assert.InRange((DateTime.Now - left).TotalSeconds, 5.5, 7.5)
     End Sub
 
-    <Fact>
-    Public Sub Sending_EachPeriodAPacketReachesTheBoard()
+    <Theory>
+    <InlineData(8, 123456, "?????00123456????")>
+    <InlineData(1, 7, "?????7???????????")>
+    Public Sub Sending_EachPeriodTheProtocol5PacketReachesTheBoard(count As Integer, weight As Integer, packet As String)
         Connect()
+        ' 17 bytes in the packet, the weight from byte 6 (the filler characters go out as "?").
+        RequestSettings($"4 5 120 1 1 12 17 6 {count} 0 1 TEST17-reply'01.02.2026 0 1 1")
         f.ComboBox3.SelectedIndex = 0
-        f.TrackBar1.Value = 200
+        f.TrackBar1.Value = weight
         f.CheckBox1.Checked = True
-        SentLast("00200000=00200000=")
+        SentLast(packet & packet)
+    End Sub
+
+    <Fact>
+    Public Sub RequestSettings_Series11HidesTestAndBlinkButNotTheWeightDisplay()
+        Connect()
+        RequestSettings(Series11)
+        Assert.True(f.Label2.Visible)
+        Assert.False(f.Label3.Visible)
+        Assert.False(f.Cmb_test.Visible)
     End Sub
 End Class
