@@ -56,7 +56,7 @@ Public Class BoardTests
         ' 49 characters of a series 17 reply are not yet enough to parse.
         cable.Send(Series17.Substring(0, 49))
         Assert.True(WaitFor(Function() f.RTB1.Text.Length = 49))
-        WaitFor(Function() False, 500)
+        WaitFor(Function() False, 500)          ' pumps past Timer1's 150 ms
         Assert.Equal("", f.Txt_protokol.Text)
         cable.Send(Series17.Substring(49))
         Assert.True(WaitFor(Function() f.Txt_protokol.Text = "Протокол 1"))

@@ -19,8 +19,8 @@ Module Board
             Do
                 Dim count = input.Read(buffer, 0, buffer.Length)
                 If count = 0 Then Exit Do
-                ' Messages carry no end mark: a command is FF, one of 0-9 or A-F and its digits, so two
-                ' that arrive together, such as FF0 and FF8, are told apart by that.
+                ' Messages carry no end mark. A command is FF, one of 0-9 or A-F and its
+                ' digits, so two that arrive together, such as FF0 and FF8, are told apart.
                 For Each message In Regex.Split(Text.Encoding.ASCII.GetString(buffer, 0, count), "(FF[0-9A-F][0-9]*)")
                     If message = "" Then Continue For
                     Console.WriteLine("< " & message)
