@@ -236,10 +236,10 @@ Partial Public Class Form1
         Inf_B3.Enabled = False
         Inf_B4.Enabled = False
         Inf_B7.Enabled = False
-        Cmb_protokol.SelectedIndex = 0
         ' In test mode the protocol list changes P_protokol locally. Izmenenie stays 0, so nothing
         ' is sent to the board.
         T_test = 1
+        Cmb_protokol.SelectedIndex = 0
 
     End Sub
 
