@@ -266,10 +266,10 @@ Partial Public Class Form1
         Tmp_txt = ""
         Try
             If Inf_B1.Text = "Подключить" Then
-                Inf_B1.Text = "Отключить"
                 SerialPort1.PortName = ComboBox1.Text
                 SerialPort1.BaudRate = ComboBox2.Text
                 SerialPort1.Open()
+                Inf_B1.Text = "Отключить"
                 ComboBox1.Enabled = False
                 ComboBox2.Enabled = False
                 My.Computer.Registry.CurrentUser.CreateSubKey("Software\InfoVes7").SetValue("Comport", ComboBox1.Text)
@@ -329,9 +329,9 @@ Partial Public Class Form1
         Timer1.Enabled = False
         ' Field 11 of the settings reply is the firmware version in the form "name'date".
         ' Characters 5-6 of it give the series number, which sets how long the whole reply must be
-        ' before it is parsed. A reply shorter than 49 characters or an unlisted series leaves
+        ' before it is parsed. A reply shorter than 33 characters or an unlisted series leaves
         ' Nums at 100 from A_sand, so nothing is parsed.
-        If Send_txt = "FF8" And Len(Tmp_txt) >= 49 Then
+        If Send_txt = "FF8" And Len(Tmp_txt) >= 33 Then
             Lbl_Version.Text = Split(Tmp_txt, " ")(11)
             Lbl_Version.Text = Split(Lbl_Version.Text, "'")(0) & "   дата:" & Split(Lbl_Version.Text, "'")(1)
             Ssers = Mid(Split(Tmp_txt, " ")(11), 5, 2)
@@ -577,7 +577,7 @@ L_1:    Cmb_b1.SelectedIndex = Split(Tmp_txt, " ")(6)
 
         End If
         If P_protokol = 4 Then
-            Text1 = "ST,GS,Д," & Format(TrackBar1.Value, "000000") & "k"
+            Text1 = "ST,GS,Д, " & Format(TrackBar1.Value, "00000000") & " kg" & vbCrLf
             Send_txt = Text1
             TextBox6.Text = Text1
 

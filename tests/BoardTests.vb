@@ -8,7 +8,7 @@ Public Class BoardTests
     ' Settings replies: colour, protocol, brightness, kg, loss of link, font, total bytes, start
     ' byte, byte count, -, splash, version'date, -, test, blink.
     Const Series17 = "4 1 120 1 1 12 17 6 8 0 1 TEST17-reply'01.02.2026 0 1 1"
-    Const Series11 = "4 1 120 1 1 12 17 6 8 0 1 TEST11-long-name'01.02.2026 0"
+    Const Series11 = "4 1 120 1 1 12 17 6 8 0 1 INFO11'01.02"
 
     Private ReadOnly cable As New Cable()
     Private ReadOnly f As Form1 = OpenForm1()
@@ -46,6 +46,7 @@ Public Class BoardTests
         f.ComboBox1.SelectedIndex = -1
         f.Inf_B1.PerformClick()
         Assert.False(f.SerialPort1.IsOpen)
+        Assert.Equal("Подключить", f.Inf_B1.Text)
     End Sub
 
     <Fact>
@@ -110,12 +111,14 @@ Public Class BoardTests
     End Sub
 
     <Theory>
-    <InlineData(8, 123456, "?????00123456????")>
-    <InlineData(1, 7, "?????7???????????")>
-    Public Sub Sending_EachPeriodTheProtocol5PacketReachesTheBoard(count As Integer, weight As Integer, packet As String)
+    <InlineData(5, 8, 123456, "?????00123456????")>
+    <InlineData(5, 1, 7, "?????7???????????")>
+    <InlineData(4, 8, 123456, "ST,GS,?, 00123456 kg" & vbCrLf)>
+    Public Sub Sending_EachPeriodTheProtocolPacketReachesTheBoard(protocol As Integer, count As Integer, weight As Integer, packet As String)
         Connect()
-        ' 17 bytes in the packet, the weight from byte 6 (the filler characters go out as "?").
-        RequestSettings($"4 5 120 1 1 12 17 6 {count} 0 1 TEST17-reply'01.02.2026 0 1 1")
+        ' Protocol 5: 17 bytes in the packet, the weight from byte 6. Protocol 4: 22 bytes, the
+        ' weight in bytes 10 to 17. Filler characters and the Cyrillic letter go out as "?".
+        RequestSettings($"4 {protocol} 120 1 1 12 17 6 {count} 0 1 TEST17-reply'01.02.2026 0 1 1")
         f.ComboBox3.SelectedIndex = 0
         f.TrackBar1.Value = weight
         f.CheckBox1.Checked = True
