@@ -71,7 +71,7 @@ Partial Class Form1
         Me.RTB1 = New System.Windows.Forms.RichTextBox()
         Me.P_Tx = New System.Windows.Forms.PictureBox()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
-        Me.sss = New System.Windows.Forms.TextBox()
+        Me.Txt_focus = New System.Windows.Forms.TextBox()
         Me.Inf_Panel1 = New Infovesy_8.Inf_Panel()
         Me.Inf_B9 = New Infovesy_8.Inf_B()
         Me.Inf_Panel4 = New Infovesy_8.Inf_Panel()
@@ -625,12 +625,12 @@ Partial Class Form1
         Me.TextBox1.Size = New System.Drawing.Size(253, 23)
         Me.TextBox1.TabIndex = 114
         '
-        'sss
+        'Txt_focus
         '
-        Me.sss.Location = New System.Drawing.Point(74, 223)
-        Me.sss.Name = "sss"
-        Me.sss.Size = New System.Drawing.Size(73, 20)
-        Me.sss.TabIndex = 115
+        Me.Txt_focus.Location = New System.Drawing.Point(74, 223)
+        Me.Txt_focus.Name = "Txt_focus"
+        Me.Txt_focus.Size = New System.Drawing.Size(73, 20)
+        Me.Txt_focus.TabIndex = 115
         '
         'Inf_Panel1
         '
@@ -891,7 +891,7 @@ Partial Class Form1
         Me.Controls.Add(Me.RTB1)
         Me.Controls.Add(Me.txt2)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.sss)
+        Me.Controls.Add(Me.Txt_focus)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -970,7 +970,7 @@ Partial Class Form1
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Cmb_font As System.Windows.Forms.ComboBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents sss As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_focus As System.Windows.Forms.TextBox
     Friend WithEvents Inf_B1 As Infovesy_8.Inf_B
     Friend WithEvents Inf_B2 As Infovesy_8.Inf_B
     Friend WithEvents Inf_B3 As Infovesy_8.Inf_B

@@ -468,7 +468,7 @@ L_1:    Cmb_b1.SelectedIndex = Split(Tmp_txt, " ")(6)
             cmb_yark.Items.Add(i)
         Next
 
-        sss.Focus()
+        Txt_focus.Focus()
 
     End Sub
 

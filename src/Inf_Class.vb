@@ -23,8 +23,8 @@ Public Class Inf_B
     End Sub
     Public Sub Mouse_Up() Handles Me.MouseUp
         Me.Size = New Size(Me.Size.Width + 1, Me.Size.Height + 1)
-        ' Focus moves to Form1.sss after every release, so the button never keeps focus.
-        Form1.sss.Focus()
+        ' Focus moves to Form1.Txt_focus after every release, so the button never keeps focus.
+        Form1.Txt_focus.Focus()
     End Sub
 End Class
 Public Class Inf_Panel
