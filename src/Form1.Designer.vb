@@ -55,7 +55,7 @@ Partial Class Form1
         Me.Lbl_Version = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Cmb_color = New System.Windows.Forms.ComboBox()
-        Me.Cmd_KG = New System.Windows.Forms.ComboBox()
+        Me.Cmb_KG = New System.Windows.Forms.ComboBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Cmb_test = New System.Windows.Forms.ComboBox()
@@ -429,17 +429,17 @@ Partial Class Form1
         Me.Cmb_color.Size = New System.Drawing.Size(93, 21)
         Me.Cmb_color.TabIndex = 38
         '
-        'Cmd_KG
+        'Cmb_KG
         '
-        Me.Cmd_KG.BackColor = System.Drawing.Color.White
-        Me.Cmd_KG.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Cmd_KG.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Cmd_KG.FormattingEnabled = True
-        Me.Cmd_KG.Items.AddRange(New Object() {"НЕТ", "ДА"})
-        Me.Cmd_KG.Location = New System.Drawing.Point(292, 95)
-        Me.Cmd_KG.Name = "Cmd_KG"
-        Me.Cmd_KG.Size = New System.Drawing.Size(52, 21)
-        Me.Cmd_KG.TabIndex = 42
+        Me.Cmb_KG.BackColor = System.Drawing.Color.White
+        Me.Cmb_KG.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Cmb_KG.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.Cmb_KG.FormattingEnabled = True
+        Me.Cmb_KG.Items.AddRange(New Object() {"НЕТ", "ДА"})
+        Me.Cmb_KG.Location = New System.Drawing.Point(292, 95)
+        Me.Cmb_KG.Name = "Cmb_KG"
+        Me.Cmb_KG.Size = New System.Drawing.Size(52, 21)
+        Me.Cmb_KG.TabIndex = 42
         '
         'Label4
         '
@@ -534,7 +534,7 @@ Partial Class Form1
         Me.Panel3.Controls.Add(Me.Cmb_test)
         Me.Panel3.Controls.Add(Me.Label3)
         Me.Panel3.Controls.Add(Me.Label4)
-        Me.Panel3.Controls.Add(Me.Cmd_KG)
+        Me.Panel3.Controls.Add(Me.Cmb_KG)
         Me.Panel3.Controls.Add(Me.Cmb_color)
         Me.Panel3.Controls.Add(Me.Label22)
         Me.Panel3.Controls.Add(Me.Lbl_Version)
@@ -955,7 +955,7 @@ Partial Class Form1
     Friend WithEvents Lbl_Version As System.Windows.Forms.Label
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents Cmb_color As System.Windows.Forms.ComboBox
-    Friend WithEvents Cmd_KG As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_KG As System.Windows.Forms.ComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Cmb_test As System.Windows.Forms.ComboBox

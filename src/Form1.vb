@@ -116,9 +116,9 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Cmd_KG_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Cmd_KG.SelectedIndexChanged
+    Private Sub Cmd_KG_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Cmb_KG.SelectedIndexChanged
         If Izmenenie = 1 Then
-            Send_txt = "FF4" & Cmd_KG.SelectedIndex
+            Send_txt = "FF4" & Cmb_KG.SelectedIndex
             A_sand()
         End If
     End Sub
@@ -398,7 +398,7 @@ Partial Public Class Form1
         Cmb_color.SelectedIndex = Split(Tmp_txt, " ")(0) - 1
         cmb_yark.Text = Split(Tmp_txt, " ")(2)
         S_massa = Split(Tmp_txt, " ")(3)
-        Cmd_KG.SelectedIndex = S_massa
+        Cmb_KG.SelectedIndex = S_massa
         Cmb_Err.SelectedIndex = Split(Tmp_txt, " ")(4)
         Cmb_font.Text = Split(Tmp_txt, " ")(5)
         Cmb_Reklama.SelectedIndex = Split(Tmp_txt, " ")(10)

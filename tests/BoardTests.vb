@@ -64,7 +64,7 @@ Public Class BoardTests
         Assert.Equal("TEST17-reply   дата:01.02.2026", f.Lbl_Version.Text)
         Assert.StartsWith("Программа VesySoft", f.TextBox2.Text)
         Assert.Equal(New Object() {1, "Синий", "120", "ДА", "ДА", "12", "Включена", "Включен", "Включено", "17", "6", "8"},
-                     New Object() {f.Cmb_protokol.SelectedIndex, f.Cmb_color.Text, f.cmb_yark.Text, f.Cmd_KG.Text, f.Cmb_Err.Text, f.Cmb_font.Text,
+                     New Object() {f.Cmb_protokol.SelectedIndex, f.Cmb_color.Text, f.cmb_yark.Text, f.Cmb_KG.Text, f.Cmb_Err.Text, f.Cmb_font.Text,
                                    f.Cmb_Reklama.Text, f.Cmb_test.Text, f.Cmb_mig.Text, f.Cmb_b1.Text, f.Cmb_b2.Text, f.Cmb_b3.Text})
         Assert.True(f.Label2.Visible AndAlso f.Label3.Visible)
     End Sub
