@@ -317,9 +317,9 @@ Partial Public Class Form1
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         Dim sDigits As String = "", c As Char
         ' Keeps only digits and the decimal point.
-        Dim red As Char() = New Char(10) {"0"c, "1"c, "2"c, "3"c, "4"c, "5"c, "6"c, "7"c, "8"c, "9"c, "."c}
+        Dim allowed As Char() = New Char(10) {"0"c, "1"c, "2"c, "3"c, "4"c, "5"c, "6"c, "7"c, "8"c, "9"c, "."c}
         For Each c In TextBox1.Text
-            If Array.IndexOf(red, c) <> -1 Then sDigits += c
+            If Array.IndexOf(allowed, c) <> -1 Then sDigits += c
         Next
 
         TextBox1.Text = sDigits
@@ -434,13 +434,11 @@ L_1:    Cmb_b1.SelectedIndex = Split(Tmp_txt, " ")(6)
     End Sub
 
     ''' <summary>
-    ''' Runs seconds * 100 + 1 passes of Sleep(0) and DoEvents, so the pause depends on machine
+    ''' Runs hundreds * 100 + 1 passes of Sleep(0) and DoEvents, so the pause depends on machine
     ''' speed rather than on time. Events such as received data are handled during it.
     ''' </summary>
-    Sub Snooze(seconds As Integer)
-        Dim stime As Integer
-        stime = seconds * 100
-        For i = 0 To stime
+    Sub Snooze(hundreds As Integer)
+        For i = 0 To hundreds * 100
             System.Threading.Thread.Sleep(0)
             Application.DoEvents()
         Next i
