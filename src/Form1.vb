@@ -286,7 +286,6 @@ Partial Public Class Form1
                 SerialPort1.Close()
                 ComboBox1.Enabled = True
                 ComboBox2.Enabled = True
-                Prog_end = 1
                 Inf_B3.Enabled = False
                 Inf_B4.Enabled = False
                 Inf_B7.Enabled = False
@@ -336,8 +335,6 @@ Partial Public Class Form1
             Lbl_Version.Text = Split(Lbl_Version.Text, "'")(0) & "   дата:" & Split(Lbl_Version.Text, "'")(1)
             Ssers = Mid(Split(Tmp_txt, " ")(11), 5, 2)
             If Ssers = 11 Then Nums = 33
-            If Ssers = 12 Then Nums = 37
-            If Ssers = 12 Then Nums = 37
             If Ssers = 12 Then Nums = 37
             If Ssers = 13 Then Nums = 40
             If Ssers = 14 Then Nums = 40

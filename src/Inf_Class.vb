@@ -9,7 +9,7 @@ Public Class Inf_B
         FlatAppearance.MouseDownBackColor = Color.Azure
         FlatAppearance.MouseOverBackColor = Color.SeaShell
         FlatStyle = Windows.Forms.FlatStyle.Flat
-        Font = New Font("Tahoma", 8.0!, FontStyle.Regular, GraphicsUnit.Point, CType(204, Byte))
+        Font = New Font("Tahoma", 8.0!, FontStyle.Regular, GraphicsUnit.Point, 204)
         Name = "Text"
         Size = New Size(177, 30)
         TabIndex = 3
