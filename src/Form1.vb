@@ -116,7 +116,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Cmd_KG_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Cmb_KG.SelectedIndexChanged
+    Private Sub Cmb_KG_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Cmb_KG.SelectedIndexChanged
         If Izmenenie = 1 Then
             Send_txt = "FF4" & Cmb_KG.SelectedIndex
             A_sand()
